@@ -13,7 +13,7 @@ namespace Bridelio.Controls
         /// <summary>
         /// Numerical types acceptable
         /// </summary>
-        public enum NumericalTypes { FloatingPoint, FloatingPointNonNegative, Integer, IntegerNonNegative, Natural };
+        public enum NumericalTypes { FloatingPoint, FloatingPointNonNegative, Integer, IntegerNonNegative, Natural, PositiveInteger, Character };
         /// <summary>
         /// Initialized before the base constructor runs, so ConfigurePatterns in the constructor
         /// sees FloatingPoint.
@@ -46,6 +46,12 @@ namespace Bridelio.Controls
 
         protected string _patternFloatingPointPosFull = @"^[0-9]*\.?[0-9]+$";
         protected string _patternFloatingPointPosPartial = @"^[0-9]*[\.]?[0-9]*$";
+
+        protected string _patternPositiveIntegerFull = @"^[1-9][0-9]*$";
+        protected string _patternPositiveIntegerPartial = @"^([1-9][0-9]*)?$";
+
+        protected string _patternCharacterFull = @"^\S+$";
+        protected string _patternCharacterPartial = @"^\S*$";
         #endregion
         /// <summary>
         /// Construct the object
@@ -82,6 +88,14 @@ namespace Bridelio.Controls
                 case NumericalTypes.IntegerNonNegative:
                     PatternPartial = _patternIntegerNonNegPartial;
                     PatternFull = _patternIntegerNonNegFull;
+                    break;
+                case NumericalTypes.PositiveInteger:
+                    PatternPartial = _patternPositiveIntegerPartial;
+                    PatternFull = _patternPositiveIntegerFull;
+                    break;
+                case NumericalTypes.Character:
+                    PatternPartial = _patternCharacterPartial;
+                    PatternFull = _patternCharacterFull;
                     break;
                 default:
                     // Values outside the enum, such as (NumericalTypes)9, land here.
