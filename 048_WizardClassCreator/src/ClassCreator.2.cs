@@ -411,6 +411,7 @@ namespace WizardClassCreator
 						// The boolean fields in check writing follow the same Convert.ToBoolean
 						// rules, so an unparsable value throws partway through the loop.
 						petuna.AcctType[loc].Checking.CheckWriting.IsPrintOnCheck = System.Convert.ToBoolean(XMLObj.ElementData);
+						petuna.AcctType[loc].Checking.CheckWriting.IsPrintOnCheckSpecified = petuna.AcctType[loc].Checking.CheckWriting.IsPrintOnCheck;
 						break;
 					case "YearsAtAddress":
 						petuna.AcctType[loc].Checking.CheckWriting.YearsAtAddress = XMLObj.ElementData;
@@ -420,6 +421,7 @@ namespace WizardClassCreator
 						break;
 					case "IsWantingMargin":
 						petuna.AcctType[loc].Checking.CheckWriting.IsWantingMargin = System.Convert.ToBoolean(XMLObj.ElementData);
+						petuna.AcctType[loc].Checking.CheckWriting.IsWantingMarginSpecified = petuna.AcctType[loc].Checking.CheckWriting.IsWantingMargin;
 						break;
 					case "PrimaryMothersMaidenName":
 						petuna.AcctType[loc].Checking.CheckWriting.PrimaryMothersMaidenName = XMLObj.ElementData;
