@@ -826,7 +826,7 @@ Partial Public Class MainForm
         'PrimaryBank
         '
         Me.PrimaryBank.AlreadyLoaded = False
-        Me.PrimaryBank.Bank = ""
+        Me.PrimaryBank.BankName = ""
         Me.PrimaryBank.CDs = ""
         Me.PrimaryBank.Checking = ""
         Me.PrimaryBank.describe = ""

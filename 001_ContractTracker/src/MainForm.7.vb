@@ -500,7 +500,7 @@ Partial Public Class MainForm
         '
         Me.Margin1.AlreadyLoaded = False
         Me.Margin1.Location = New System.Drawing.Point(288, 408)
-        Me.Margin1.Margin = ""
+        Me.Margin1.MarginConst = ""
         Me.Margin1.Name = "Margin1"
         Me.Margin1.Size = New System.Drawing.Size(216, 48)
         Me.Margin1.TabIndex = 4

@@ -261,7 +261,7 @@ Partial Public Class MainForm
         Me.PrimaryOfficer.Location = New System.Drawing.Point(8, 144)
         Me.PrimaryOfficer.Name = "PrimaryOfficer"
         Me.PrimaryOfficer.Names = ""
-        Me.PrimaryOfficer.Officer = ""
+        Me.PrimaryOfficer.OfficerStatus = ""
         Me.PrimaryOfficer.Size = New System.Drawing.Size(384, 104)
         Me.PrimaryOfficer.TabIndex = 1
         Me.PrimaryOfficer.Tag = "OfficerStatus"
@@ -318,7 +318,7 @@ Partial Public Class MainForm
         Me.Holder2Officer.Location = New System.Drawing.Point(8, 144)
         Me.Holder2Officer.Name = "Holder2Officer"
         Me.Holder2Officer.Names = ""
-        Me.Holder2Officer.Officer = ""
+        Me.Holder2Officer.OfficerStatus = ""
         Me.Holder2Officer.Size = New System.Drawing.Size(384, 104)
         Me.Holder2Officer.TabIndex = 1
         Me.Holder2Officer.Tag = "OfficerStatus"
@@ -386,7 +386,7 @@ Partial Public Class MainForm
         Me.Holder3Officer.Location = New System.Drawing.Point(8, 144)
         Me.Holder3Officer.Name = "Holder3Officer"
         Me.Holder3Officer.Names = ""
-        Me.Holder3Officer.Officer = ""
+        Me.Holder3Officer.OfficerStatus = ""
         Me.Holder3Officer.Size = New System.Drawing.Size(384, 104)
         Me.Holder3Officer.TabIndex = 1
         Me.Holder3Officer.Tag = "OfficerStatus"
@@ -454,7 +454,7 @@ Partial Public Class MainForm
         Me.Holder4Officer.Location = New System.Drawing.Point(8, 144)
         Me.Holder4Officer.Name = "Holder4Officer"
         Me.Holder4Officer.Names = ""
-        Me.Holder4Officer.Officer = ""
+        Me.Holder4Officer.OfficerStatus = ""
         Me.Holder4Officer.Size = New System.Drawing.Size(384, 104)
         Me.Holder4Officer.TabIndex = 1
         Me.Holder4Officer.Tag = "OfficerStatus"

@@ -105,7 +105,7 @@ Partial Public Class MainForm
         'Holder2Bank
         '
         Me.Holder2Bank.AlreadyLoaded = False
-        Me.Holder2Bank.Bank = ""
+        Me.Holder2Bank.BankName = ""
         Me.Holder2Bank.CDs = ""
         Me.Holder2Bank.Checking = ""
         Me.Holder2Bank.describe = ""
@@ -316,7 +316,7 @@ Partial Public Class MainForm
         'Holder3Bank
         '
         Me.Holder3Bank.AlreadyLoaded = False
-        Me.Holder3Bank.Bank = ""
+        Me.Holder3Bank.BankName = ""
         Me.Holder3Bank.CDs = ""
         Me.Holder3Bank.Checking = ""
         Me.Holder3Bank.describe = ""
@@ -527,7 +527,7 @@ Partial Public Class MainForm
         'Holder4Bank
         '
         Me.Holder4Bank.AlreadyLoaded = False
-        Me.Holder4Bank.Bank = ""
+        Me.Holder4Bank.BankName = ""
         Me.Holder4Bank.CDs = ""
         Me.Holder4Bank.Checking = ""
         Me.Holder4Bank.describe = ""

@@ -713,7 +713,7 @@ Partial Public Class MainForm
         Me.ThirdParty.Size = New System.Drawing.Size(224, 72)
         Me.ThirdParty.TabIndex = 2
         Me.ThirdParty.Tag = "ThirdPartyTradeAuth"
-        Me.ThirdParty.ThirdParty = ""
+        Me.ThirdParty.Checked = ""
         '
         'grbExperience
         '

@@ -1,15 +1,18 @@
 Imports System.IO
 Imports XMLTypes
+Imports ContractTracker
 
 ''' <summary>
-''' What the tests share: the program's files where its code looks for them, a control found by
-''' its Tag, and a section saved through ClassCreator and read back through ptretrv.
+''' What the tests share: the program's files where its code looks for them, a fresh start of the
+''' program, a control found by its Tag, and a section saved through ClassCreator and read back
+''' through ptretrv.
 ''' </summary>
 Friend Module TestProgram
 
     ''' <summary>
     ''' Under the test host, Application.StartupPath is the host's own folder, so the program's
-    ''' lists are put in its XML folder; zipcodes.resx is read from the current folder.
+    ''' lists are put in its XML folder; zipcodes.resx and FileLayout.resources are read from the
+    ''' current folder.
     ''' </summary>
     Friend Sub Prepare()
         Dim strOutput As String = AppDomain.CurrentDomain.BaseDirectory
@@ -19,6 +22,31 @@ Friend Module TestProgram
             File.Copy(strFile, Path.Combine(strLists, Path.GetFileName(strFile)), True)
         Next
         Directory.SetCurrentDirectory(strOutput)
+    End Sub
+
+    ''' <summary>
+    ''' Puts the program's shared state back as a fresh start leaves it, with the data files in a
+    ''' new folder of their own, and FileLayout.resources naming strFile in strFileType as the
+    ''' start screen writes it.
+    ''' </summary>
+    Friend Sub StartProgram(Optional ByVal strFile As String = "", Optional ByVal strFileType As String = "XML")
+        Prepare()
+        strFileLocation = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(strFileLocation)
+        strFileName = strFile
+        strFileSaveType = strFileType
+        StoreFileNames()
+        objXMLClassCreator = Nothing
+        objRetrieve = Nothing
+        strOldAccount = ""
+        strAccountNumber = ""
+        strAccountType = ""
+        strActiveTab = "tbpAccountDetail"
+        strActiveSubTab = "tbpPrimary"
+        strActiveThirdLevelTab = "tbpPrimaryTemporary"
+        blnModifyRecord = False
+        blnQueueOpen = False
+        blnClearTabs = False
     End Sub
 
     ''' <summary>
@@ -32,6 +60,14 @@ Friend Module TestProgram
         Next
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' Picks an item of a list, as a user does.
+    ''' </summary>
+    Friend Sub Pick(ByVal ctl As Control, ByVal strItem As String)
+        Dim cbo As ComboBox = ctl
+        cbo.SelectedIndex = cbo.FindStringExact(strItem)
+    End Sub
 
     ''' <summary>
     ''' Sends the section to ClassCreator as MainForm does, writes the XML file, and reads the
