@@ -31,6 +31,9 @@ Partial Public Class MainForm
     Private Sub tbpHolder4Security_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles tbpHolder4Security.Paint
         If blnModifyRecord And sender.enabled Then LoadTabData(sender)
     End Sub
+    Private Sub tbpTransactions_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles tbpTransactions.Paint
+        If blnModifyRecord And sender.enabled Then LoadTabData(sender)
+    End Sub
     'UPGRADE_WARNING: Event tbpAccountDetail.Paint may fire when form is initialized. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="88B12AE1-6DE0-48A0-86F1-60C0686C026A"'
     Private Sub tbpAccountDetail_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles tbpAccountDetail.Paint
         ' The body sits in its own routine that names tbpAccountDetail directly instead of using

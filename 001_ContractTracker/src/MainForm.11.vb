@@ -660,7 +660,7 @@ Partial Public Class MainForm
 
         With objRetrieve
 
-            .LoadXML(strFileLocation & strFileName)
+            LoadSavedFile(objRetrieve, strFileLocation & strFileName)
 
             ' This must come before strAccountNumber is assigned, because ClearObjects resets
             ' strAccountNumber to "". Swapping the two lines would leave the account number empty.

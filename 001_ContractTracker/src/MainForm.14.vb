@@ -201,6 +201,11 @@ Partial Public Class MainForm
                 ' Inside a group box only asset, investment and retirement controls are saved. Any
                 ' other control placed in a group box is ignored.
                 For Each cntlChildFlex As Control In cntlFlexible.Controls
+                    ' The group box's name has no holder prefix, so the holder comes from each
+                    ' control's own name, as LoadTabData reads it.
+                    For intHolder As Integer = 2 To 4
+                        If cntlChildFlex.Name.IndexOf("Holder" & intHolder) = 0 Then intIndicator = intHolder
+                    Next
                     If TypeOf cntlChildFlex Is AssetControl.AssetControl Then
                         Dim myObject As AssetControl.AssetControl = cntlChildFlex
                         objXMLClassCreator.SendToClass(strAccountNumber, "Asset", intIndicator, myObject.RetrieveXMLObject)

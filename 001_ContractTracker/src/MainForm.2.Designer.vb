@@ -196,6 +196,7 @@ Partial Public Class MainForm
         Me.Holder2Other.Plan = ""
         Me.Holder2Other.Size = New System.Drawing.Size(256, 72)
         Me.Holder2Other.TabIndex = 8
+        Me.Holder2Other.Tag = "RetirementOther"
         '
         'Holder2Money
         '
@@ -352,6 +353,7 @@ Partial Public Class MainForm
         Me.Holder3Other.Plan = ""
         Me.Holder3Other.Size = New System.Drawing.Size(256, 72)
         Me.Holder3Other.TabIndex = 8
+        Me.Holder3Other.Tag = "RetirementOther"
         '
         'Holder3Money
         '
@@ -508,6 +510,7 @@ Partial Public Class MainForm
         Me.Holder4Other.Plan = ""
         Me.Holder4Other.Size = New System.Drawing.Size(256, 72)
         Me.Holder4Other.TabIndex = 8
+        Me.Holder4Other.Tag = "RetirementOther"
         '
         'Holder4Money
         '

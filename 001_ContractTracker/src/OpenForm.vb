@@ -251,7 +251,9 @@ Public Class OpenForm
         lstAccounts.Items.Clear()  'Clear the list if it exists
         ' objRetrieve is shared module state and is replaced by each load.
         objRetrieve = New ptretrv
-        objRetrieve.LoadXML(modUniversal.strFileLocation & cboOpenFile.Text)
+        ' The stored save type tells the format the file was written in.
+        RetrieveFileNames()
+        LoadSavedFile(objRetrieve, modUniversal.strFileLocation & cboOpenFile.Text)
         Try
             ' A file with no account index surfaces as a NullReferenceException, which is reported
             ' below as an empty file.

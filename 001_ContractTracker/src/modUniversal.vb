@@ -81,6 +81,20 @@ Module modUniversal
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Reads a data file back through ptretrv in the format SaveXMLQueue writes it.
+    ''' </summary>
+    Public Sub LoadSavedFile(ByVal objLoader As ptretrv, ByVal strFile As String)
+        Select Case strFileSaveType
+            Case "XML"
+                objLoader.LoadXML(strFile)
+            Case "SOAP"
+                objLoader.LoadSOAP(strFile)
+            Case Else
+                objLoader.LoadBinary(strFile)
+        End Select
+    End Sub
+
     Public Sub CloseXMLQueue()
         'Close it
         objXMLClassCreator.ClearClasses()

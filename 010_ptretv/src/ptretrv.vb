@@ -122,7 +122,7 @@ Public Class ptretrv
                 Case "AssetStocks"
                     Return GetSpecificAsset("Stocks", intAttribute)
                 Case "AssetCDs"
-                    Return GetSpecificAsset("CD's", intAttribute)
+                    Return GetSpecificAsset("CDs", intAttribute)
                 Case "AssetRealEstate"
                     Return GetSpecificAsset("RealEstate", intAttribute)
                 Case "AssetAnnuities"
@@ -158,9 +158,9 @@ Public Class ptretrv
                 Case "VacationHome"
                     Return GetGoal("VacationHome")
                 Case "LongTermCare"
-                    Return GetGoal("LongTermCare")
-                Case "ProveForDependent"
-                    Return GetGoal("ProvideForDependent")
+                    Return GetGoal("Long-TermCare")
+                Case "ProvideForDependent"
+                    Return GetGoal("ProvideforDependent")
                 Case "ExperienceOther"
                     Return GetGoal("Other")
                 Case "Stocks"
@@ -174,7 +174,7 @@ Public Class ptretrv
                 Case "Options"
                     Return GetExperience("Options")
                 Case "CDs"
-                    Return GetExperience("CD's")
+                    Return GetExperience("CDs")
                 Case "BrokerTradeDiscretion"
                     Return GetBrokerDiscretion()
                 Case "ThirdPartyTradeAuth"
@@ -1077,6 +1077,7 @@ Public Class ptretrv
                         Me.AddToList(arrList, CType(intAttrib, String), .MaritalStatus, "MaritalStatus")
                         Me.AddToList(arrList, CType(intAttrib, String), .Name, "Name")
                         Me.AddToList(arrList, CType(intAttrib, String), .SSNTaxID.TaxNumber, "TaxNumber")
+                        Me.AddToList(arrList, CType(intAttrib, String), .SSNTaxID.TaxType, "TaxType")
                         Me.AddToList(arrList, CType(intAttrib, String), .DateOfBirth, "DateOfBirth")
                         Me.AddToList(arrList, CType(intAttrib, String), .Is401KParticipant, "Is401KParticipant")
                         Me.AddToList(arrList, CType(intAttrib, String), .Value401K, "Value401K")

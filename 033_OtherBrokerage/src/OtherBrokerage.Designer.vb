@@ -160,7 +160,7 @@ Partial Class OtherBrokerage
         '
         'colCheckwriting
         '
-        Me.colCheckwriting.Text = "Checkwriting"
+        Me.colCheckwriting.Text = "Check Writing"
         Me.colCheckwriting.Width = 100
         '
         'colDebitCard

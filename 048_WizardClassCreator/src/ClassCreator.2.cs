@@ -18,21 +18,22 @@ namespace WizardClassCreator
 		/// <param name="member">FamilyID</param>
 		public void RemoveAllDependents(string AccountNumber, string AccountID, int member)
 		{
+			// Members 2 to 4 sit in slots 1 to 3, where SetDependentInformation stores them.
+			int slot = member == 0 ? 0 : member - 1;
 			for( int i = 0; i < petuna.AcctType.Length; i++ )
 			{
-				// The length check keeps Families[member] in range. Here member is a raw Families
-				// index, unlike the member codes used by the Set methods.
-				if( petuna.AcctType[i].AccountID == AccountID && petuna.AcctType[i].Families.Length > member )
+				// The length check keeps Families[slot] in range.
+				if( petuna.AcctType[i].AccountID == AccountID && petuna.AcctType[i].Families.Length > slot )
 				{ 
 					// A null Dependent array means there is nothing to remove, and the search goes
 					// on to later accounts with the same AccountID.
-					if( petuna.AcctType[i].Families[member].DependentInformation.Dependent != null )
+					if( petuna.AcctType[i].Families[slot].DependentInformation.Dependent != null )
 					{
 						// Removal runs from the highest index down, so each RemoveDependent call
 						// leaves the indexes still to be visited unchanged.
-						for( int j = petuna.AcctType[i].Families[member].DependentInformation.Dependent.Length; j >= 0; j-- )
+						for( int j = petuna.AcctType[i].Families[slot].DependentInformation.Dependent.Length; j >= 0; j-- )
 						{
-							petuna.AcctType[i].Families[member].DependentInformation.RemoveDependent( j );
+							petuna.AcctType[i].Families[slot].DependentInformation.RemoveDependent( j );
 						}
 						// The search stops at the first matching account whose dependents were
 						// cleared, so only one account is affected per call.

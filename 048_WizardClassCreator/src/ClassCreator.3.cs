@@ -425,17 +425,18 @@ namespace WizardClassCreator {
 		}
 
 		/// <summary>
-		/// Clears duplicate copies for a single mailing slot. The slot index is member itself and
-		/// does not go through the member - 1 mapping used by the Set methods. The Length check
-		/// keeps Mails[member] in range.
+		/// Clears duplicate copies for a single member's mailing slot. The Length check keeps
+		/// Mails[slot] in range.
 		/// </summary>
 		public void RemoveAllDuplicateCopies( string AccountNumber, string AccountID, int member ) {
+			// Members 2 to 4 sit in slots 1 to 3, where SetDuplicateCopies stores them.
+			int slot = member == 0 ? 0 : member - 1;
 			for ( int i = 0; i < this.petuna.AcctType.Length; i++ ) {
 				if ( this.petuna.AcctType[ i ].AccountID == AccountID &&
-					this.petuna.AcctType[ i ].Mails.Length > member ) {
-					if ( this.petuna.AcctType[ i ].Mails[ member ].DuplicateCopies != null ) {
-						for ( int j = this.petuna.AcctType[ i ].Mails[ member ].DuplicateCopies.Length; j >= 0 ; j-- )
-							this.petuna.AcctType[ i ].Mails[ member ].RemoveDuplicateCopy( j );
+					this.petuna.AcctType[ i ].Mails.Length > slot ) {
+					if ( this.petuna.AcctType[ i ].Mails[ slot ].DuplicateCopies != null ) {
+						for ( int j = this.petuna.AcctType[ i ].Mails[ slot ].DuplicateCopies.Length; j >= 0 ; j-- )
+							this.petuna.AcctType[ i ].Mails[ slot ].RemoveDuplicateCopy( j );
 						// The break is inside the null check. If the matching account has no
 						// copies for this slot, the search goes on to later accounts with the same
 						// AccountID.

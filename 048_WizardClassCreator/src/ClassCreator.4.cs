@@ -301,12 +301,14 @@ namespace WizardClassCreator
 						      break;
 						    case 10:
 							petuna.AcctType[loc].Employments[0].Retired.IsRetired = System.Convert.ToBoolean(itemZ3.ElementData);
+							petuna.AcctType[loc].Employments[0].Retired.IsRetiredSpecified = petuna.AcctType[loc].Employments[0].Retired.IsRetired;
 						      break;
 						    case 11:
 							petuna.AcctType[loc].Employments[0].Retired.PreviousEmployer = itemZ3.ElementData;
 						      break;
 						    case 12:
 							petuna.AcctType[loc].Employments[0].Other.IsOther = System.Convert.ToBoolean(itemZ3.ElementData);
+							petuna.AcctType[loc].Employments[0].Other.IsOtherSpecified = petuna.AcctType[loc].Employments[0].Other.IsOther;
 						      break;
 						    case 13:
 							petuna.AcctType[loc].Employments[0].Other.Description = itemZ3.ElementData;
@@ -370,12 +372,14 @@ namespace WizardClassCreator
 						      continue;
 						    case 10:
 							petuna.AcctType[loc].Employments[i].Retired.IsRetired = System.Convert.ToBoolean(itemZ3.ElementData);
+							petuna.AcctType[loc].Employments[i].Retired.IsRetiredSpecified = petuna.AcctType[loc].Employments[i].Retired.IsRetired;
 						      continue;
 						    case 11:
 							petuna.AcctType[loc].Employments[i].Retired.PreviousEmployer = itemZ3.ElementData;
 						      continue;
 						    case 12:
 							petuna.AcctType[loc].Employments[i].Other.IsOther = System.Convert.ToBoolean(itemZ3.ElementData);
+							petuna.AcctType[loc].Employments[i].Other.IsOtherSpecified = petuna.AcctType[loc].Employments[i].Other.IsOther;
 						      continue;
 						    case 13:
 							petuna.AcctType[loc].Employments[i].Other.Description = itemZ3.ElementData;

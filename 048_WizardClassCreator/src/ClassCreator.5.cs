@@ -495,9 +495,8 @@ namespace WizardClassCreator
 						switch(node.CtrlTagName) 
 						{
 							case "Mail":
-								// For the main applicant, the Mail, Phone and Email flags are
-								// parsed from the answer text, so the tag and its value both
-								// count.
+								// The Mail, Phone and Email flags are parsed from the answer
+								// text, so the tag and its value both count.
 								this.petuna.AcctType[loc].Contacts[0].PreferredContactMethod.Mail = Convert.ToBoolean(node.ElementData);
 								break;
 							case "Phone":
@@ -530,16 +529,13 @@ namespace WizardClassCreator
 						switch(node.CtrlTagName) 
 						{
 							case "Mail":
-								// For joint members, the Mail, Phone and Email flags are set to
-								// true whenever the tag is present, and the answer text is not
-								// read.
-								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Mail = true;
+								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Mail = Convert.ToBoolean(node.ElementData);
 								break;
 							case "Phone":
-								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Phone = true;
+								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Phone = Convert.ToBoolean(node.ElementData);
 								break;
 							case "Email":
-								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Email = true;
+								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.Email = Convert.ToBoolean(node.ElementData);
 								break;
 							case "BestContactTime":
 								this.petuna.AcctType[loc].Contacts[index].PreferredContactMethod.BestContactTime = node.ElementData;

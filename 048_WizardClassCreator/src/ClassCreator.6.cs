@@ -667,6 +667,8 @@ namespace WizardClassCreator
 			h.Add("TaxType", 11);
 			h.Add("TaxNumber", 12);
 			h.Add("Home", 13);
+			// The associate list has one phone column, kept as the home number.
+			h.Add("PhoneNumber", 13);
 			h.Add("Work", 14);
 			h.Add("WorkExt", 15);
 			h.Add("Mobile", 16);

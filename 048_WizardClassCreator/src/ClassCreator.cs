@@ -489,20 +489,20 @@ namespace WizardClassCreator
         /// </summary>
         public void RemoveAllOtherBrokerages(string AccountNumber, string AccountID, int member)
         {
-            // Here member is used directly as an index into Financials, unlike the Set methods,
-            // where members 2 to 4 map to slots 1 to 3. The Length check guards against an index
-            // that is too high.
+            // Members 2 to 4 sit in slots 1 to 3, where SetOtherBrokerage stores them. The Length
+            // check guards against an index that is too high.
+            int slot = member == 0 ? 0 : member - 1;
             for (int i = 0; i < this.petuna.AcctType.Length; i++)
             {
-                if (this.petuna.AcctType[i].AccountID == AccountID && this.petuna.AcctType[i].Financials.Length > member)
+                if (this.petuna.AcctType[i].AccountID == AccountID && this.petuna.AcctType[i].Financials.Length > slot)
                 {
-                    if (this.petuna.AcctType[i].Financials[member].OtherBrokerage != null)
+                    if (this.petuna.AcctType[i].Financials[slot].OtherBrokerage != null)
                     {
                         // Same backward removal as the overload above, starting one past the last
                         // index.
-                        for (int k = this.petuna.AcctType[i].Financials[member].OtherBrokerage.Length; k >= 0; k--)
+                        for (int k = this.petuna.AcctType[i].Financials[slot].OtherBrokerage.Length; k >= 0; k--)
                         {
-                            this.petuna.AcctType[i].Financials[member].RemoveOtherBrokerage(k);
+                            this.petuna.AcctType[i].Financials[slot].RemoveOtherBrokerage(k);
                         }
 
                         // The loop ends only after a match whose list was not null; if the

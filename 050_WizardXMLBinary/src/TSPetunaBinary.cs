@@ -300,6 +300,13 @@ namespace WizardXMLBinary
 				item[OutsideAssets.Length] = new OutsideAsset();
 				OutsideAssets = item;
 			}
+			// An OutsideAsset read back from XML with no Asset elements gets an empty array, as
+			// CheckForFamily does for dependents.
+			for(int j=0; j<OutsideAssets.Length;j++)
+			{
+				if (OutsideAssets[j].Assets.Asset == null)
+					OutsideAssets[j].Assets.Asset = new Asset[0];
+			}
 		}		
 		/// <summary>
 		/// As you add more objects to the array,
@@ -346,6 +353,13 @@ namespace WizardXMLBinary
 				Financials.CopyTo(item,0);
 				item[Financials.Length] = new Financial();
 				Financials = item;
+			}
+			// A Financial read back from XML with no OtherBrokerage elements gets an empty array,
+			// as CheckForFamily does for dependents.
+			for(int j=0; j<Financials.Length;j++)
+			{
+				if (Financials[j].OtherBrokerage == null)
+					Financials[j].OtherBrokerage = new OtherBrokerage[0];
 			}
 		}		
 		/// <summary>

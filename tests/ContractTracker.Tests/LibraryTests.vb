@@ -4,22 +4,6 @@ Imports Xunit
 
 Public Class LibraryTests
 
-    Friend Shared Function Item(ByVal tag As String, ByVal data As String) As cXMLObject
-        Dim obj As New cXMLObject
-        obj.CtrlTagName = tag
-        obj.ElementData = data
-        obj.AttrData = ""
-        Return obj
-    End Function
-
-    Friend Shared Function ByTag(ByVal list As ArrayList) As Dictionary(Of String, String)
-        Dim values As New Dictionary(Of String, String)
-        For Each obj As cXMLObject In list
-            If Not values.ContainsKey(obj.CtrlTagName) Then values.Add(obj.CtrlTagName, obj.ElementData)
-        Next
-        Return values
-    End Function
-
     <Theory>
     <InlineData("XML")>
     <InlineData("SOAP")>

@@ -62,21 +62,6 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' Shows the wizard, enters an account number and type on the first page and moves on to the
-    ''' names page, as a user starts an account.
-    ''' </summary>
-    Friend Shared Function StartAccount(ByVal strType As String) As MainForm
-        Dim frmMain As New MainForm
-        frmMain.Show()
-        Application.DoEvents()
-        Field(frmMain.AccountInfo1, "Number").Text = "A100"
-        Pick(Field(frmMain.AccountInfo1, "Type"), strType)
-        frmMain.btnContactMovenext.PerformClick()
-        Application.DoEvents()
-        Return frmMain
-    End Function
-
-    ''' <summary>
     ''' Shows each page of the tab control, and of the tab controls inside it, in turn, so that
     ''' each page's Paint handler runs.
     ''' </summary>

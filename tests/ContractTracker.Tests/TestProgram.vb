@@ -36,6 +36,16 @@ Friend Module TestProgram
         strFileName = strFile
         strFileSaveType = strFileType
         StoreFileNames()
+        ResetSession()
+    End Sub
+
+    ''' <summary>
+    ''' The shared state as the program starts: the data file's name and format are read from
+    ''' FileLayout.resources when they are needed.
+    ''' </summary>
+    Friend Sub ResetSession()
+        strFileName = Nothing
+        strFileSaveType = Nothing
         objXMLClassCreator = Nothing
         objRetrieve = Nothing
         strOldAccount = ""
@@ -48,6 +58,68 @@ Friend Module TestProgram
         blnQueueOpen = False
         blnClearTabs = False
     End Sub
+
+    ''' <summary>
+    ''' Shows the wizard, enters an account number and type on the first page and moves on to the
+    ''' names page, as a user starts an account.
+    ''' </summary>
+    Friend Function StartAccount(ByVal strType As String) As MainForm
+        Dim frmMain As New MainForm
+        frmMain.Show()
+        Application.DoEvents()
+        Field(frmMain.AccountInfo1, "Number").Text = "A100"
+        Pick(Field(frmMain.AccountInfo1, "Type"), strType)
+        frmMain.btnContactMovenext.PerformClick()
+        Application.DoEvents()
+        Return frmMain
+    End Function
+
+    ''' <summary>
+    ''' Closes the wizard and opens the account again in a new session, as Edit Account on the
+    ''' start screen does.
+    ''' </summary>
+    Friend Function ReopenAccount(ByVal frmOld As MainForm) As MainForm
+        frmOld.Dispose()
+        ResetSession()
+        strAccountNumber = "A100"
+        Dim frmMain As New MainForm
+        frmMain.Show()
+        Application.DoEvents()
+        Return frmMain
+    End Function
+
+    ''' <summary>
+    ''' Brings the pages holding ctl to the front, outermost first, so that each one's Paint
+    ''' handler fills its lists and, for a reopened account, loads it.
+    ''' </summary>
+    Friend Sub ShowControl(ByVal ctl As Control)
+        Dim tbpPages As New List(Of TabPage)
+        Dim ctlParent As Control = ctl
+        While ctlParent IsNot Nothing
+            If TypeOf ctlParent Is TabPage Then tbpPages.Insert(0, ctlParent)
+            ctlParent = ctlParent.Parent
+        End While
+        For Each tbpPage In tbpPages
+            CType(tbpPage.Parent, TabControl).SelectedTab = tbpPage
+            tbpPage.Refresh()
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Menu Save with the top-level page holding ctl in front.
+    ''' </summary>
+    Friend Sub SavePage(ByVal frmMain As MainForm, ByVal ctl As Control)
+        ShowControl(ctl)
+        frmMain.mnuSave.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The control named strName inside ctlParent.
+    ''' </summary>
+    Friend Function Named(ByVal ctlParent As Control, ByVal strName As String) As Control
+        Return ctlParent.Controls.Find(strName, True)(0)
+    End Function
 
     ''' <summary>
     ''' The control inside ctlParent whose Tag is strTag, the box a user types into.
@@ -68,6 +140,22 @@ Friend Module TestProgram
         Dim cbo As ComboBox = ctl
         cbo.SelectedIndex = cbo.FindStringExact(strItem)
     End Sub
+
+    Friend Function Item(ByVal tag As String, ByVal data As String) As cXMLObject
+        Dim obj As New cXMLObject
+        obj.CtrlTagName = tag
+        obj.ElementData = data
+        obj.AttrData = ""
+        Return obj
+    End Function
+
+    Friend Function ByTag(ByVal list As ArrayList) As Dictionary(Of String, String)
+        Dim values As New Dictionary(Of String, String)
+        For Each obj As cXMLObject In list
+            If Not values.ContainsKey(obj.CtrlTagName) Then values.Add(obj.CtrlTagName, obj.ElementData)
+        Next
+        Return values
+    End Function
 
     ''' <summary>
     ''' Sends the section to ClassCreator as MainForm does, writes the XML file, and reads the
