@@ -623,6 +623,7 @@ Partial Public Class MainForm
 
         ' Returns to the first page so the next entry starts from the beginning.
         tbcContacts.SelectedIndex = 0
+        strActiveTab = "tbpAccountDetail"
 
         Cursor.Current = Cursors.Default
 

@@ -198,6 +198,8 @@ Partial Public Class MainForm
         Else
             NavigateTabs(objGlobalTabControl)
         End If
+        ' The page moved to is the one a later tab click saves.
+        strActiveTab = tbcContacts.SelectedTab.Name
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Sub
 

@@ -62,6 +62,9 @@ Partial Public Class MainForm
         For Each objTabpage In tbcContacts.TabPages
             'The code below makes the assumption that you are checking for the tabpage control
             If objTabpage.Name = strActiveTab Then
+                ' As with Move Next, leaving the account detail tab records the account number
+                ' first, so that the page can be saved.
+                If objTabpage.Name = "tbpAccountDetail" Then SetAccountNumber(objTabpage)
                 'You should save the data here.
                 If strAccountNumber.Length > 0 Then
                     SaveTabData(objTabpage)

@@ -86,7 +86,6 @@ Partial Public Class Maintenance
         '
         'rdoSoap
         '
-        Me.rdoSoap.Enabled = False
         Me.rdoSoap.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.rdoSoap.Location = New System.Drawing.Point(144, 24)
         Me.rdoSoap.Name = "rdoSoap"
@@ -96,7 +95,6 @@ Partial Public Class Maintenance
         '
         'rdoBinary
         '
-        Me.rdoBinary.Enabled = False
         Me.rdoBinary.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.rdoBinary.Location = New System.Drawing.Point(8, 48)
         Me.rdoBinary.Name = "rdoBinary"

@@ -24,7 +24,7 @@ Partial Public Class Maintenance
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         ' Exit discards any edits; nothing is stored.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
@@ -41,7 +41,7 @@ Partial Public Class Maintenance
             strFileSaveType = "Binary"
         End If
         Call StoreFileNames()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub VerifyFileChange()

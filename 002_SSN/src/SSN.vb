@@ -98,10 +98,12 @@ Partial Public Class SSN
                 Next
                 'if the value where not the same then use the sorce value
                 'value is wrong so reset
-                If lngList = cboSSNTaxID.Items.Count - 1 And strTaxType = "" Then
+                If lngList = cboSSNTaxID.Items.Count And strTaxType = "" Then
                     cboSSNTaxID.SelectedIndex = lngListIndex
                 End If
             End With
+            ' Found or not, the match is over, so the user's own choices count again.
+            blnMatchingTaxID = False
         Catch EX1 As Exception
             MessageBox.Show(EX1.ToString)
         End Try

@@ -103,18 +103,16 @@ Public Class Income
         End If
     End Sub
 
-    ' The lists are filled again on every repaint of the page, so with no lookup given each one
-    ' selects the value it already shows.
     Public Sub GetIncomeList(ByVal strLookup As String)
-        LoadComboBox(strAmountList, cboIncome, IIf(strLookup = "", cboIncome.Text, strLookup))
+        LoadComboBox(strAmountList, cboIncome, strLookup)
     End Sub
 
     Public Sub GetLiquidAssetsList(ByVal strLookup As String)
-        LoadComboBox(strAmountList, cboLiquidAssets, IIf(strLookup = "", cboLiquidAssets.Text, strLookup))
+        LoadComboBox(strAmountList, cboLiquidAssets, strLookup)
     End Sub
 
     Public Sub GetNetWorthList(ByVal strLookup As String)
-        LoadComboBox(strAmountList, cboNetWorth, IIf(strLookup = "", cboNetWorth.Text, strLookup))
+        LoadComboBox(strAmountList, cboNetWorth, strLookup)
     End Sub
 
     'Retrieve an XMLObject containing data from all fields

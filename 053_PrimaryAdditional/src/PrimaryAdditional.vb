@@ -122,10 +122,8 @@ Public Class PrimaryAdditional
         End If
     End Sub
 
-    ' The list is filled again on every repaint of the page, so with no lookup given it selects
-    ' the value it already shows.
     Public Sub GetAmountList(ByVal strAmount As String)
-        LoadComboBox(strAmountList, cboCostBasis, IIf(strAmount = "", cboCostBasis.Text, strAmount))
+        LoadComboBox(strAmountList, cboCostBasis, strAmount)
     End Sub
 
     ''' <summary>

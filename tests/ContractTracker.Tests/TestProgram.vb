@@ -115,6 +115,15 @@ Friend Module TestProgram
     End Sub
 
     ''' <summary>
+    ''' Clicks a tab of the wizard's top row, as a user moves to another page.
+    ''' </summary>
+    Friend Sub ClickTab(ByVal frmMain As MainForm, ByVal tbpPage As TabPage)
+        frmMain.tbcContacts.SelectedTab = tbpPage
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frmMain.tbcContacts, {EventArgs.Empty})
+        ShowControl(tbpPage)
+    End Sub
+
+    ''' <summary>
     ''' The control named strName inside ctlParent.
     ''' </summary>
     Friend Function Named(ByVal ctlParent As Control, ByVal strName As String) As Control
