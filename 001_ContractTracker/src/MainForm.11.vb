@@ -611,13 +611,13 @@ Partial Public Class MainForm
 
         If tbcContacts.SelectedTab.Name = "tbpAccountDetail" Then SetAccountNumber(tbcContacts.SelectedTab)
 
-        ' Cleared before saving and clearing, so Paint handlers on the emptied form stop calling
-        ' LoadTabData for the record just saved.
-        blnModifyRecord = False
-
         SaveTabData(tbcContacts.SelectedTab)
 
         SaveXMLQueue()
+
+        ' Cleared after saving and before clearing, so Paint handlers on the emptied form stop
+        ' calling LoadTabData for the record just saved.
+        blnModifyRecord = False
 
         ClearObjects()
 
@@ -741,6 +741,7 @@ Partial Public Class MainForm
 
         strAccountNumber = ""
         strAccountType = ""
+        colLoadedPages.Clear()
     End Sub
 #End Region
 

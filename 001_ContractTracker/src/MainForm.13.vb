@@ -2,6 +2,10 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 
+    ' The pages LoadTabData has walked for the account shown. On a reopened account SaveTabData
+    ' sends only their sections, so a page never loaded keeps what the record holds.
+    Private colLoadedPages As New HashSet(Of Control)
+
     ''' <summary>
     ''' Walks the controls of one container and fills every recognised section from objRetrieve. It
     ''' recurses into group boxes, and into tab controls and tab pages only while they are enabled.
@@ -10,6 +14,8 @@ Partial Public Class MainForm
     ''' carries on with the next control.
     ''' </summary>
     Private Sub LoadTabData(ByVal ctlTabPage As Control)
+
+        colLoadedPages.Add(ctlTabPage)
 
         ' This procedure will be the main loop used to access data from the database and
         ' populate all of the controls and tabs with available information.

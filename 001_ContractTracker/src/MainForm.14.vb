@@ -197,6 +197,9 @@ Partial Public Class MainForm
                 If cntlFlexible.Enabled Then SaveTabData(cntlFlexible)
             ElseIf TypeOf cntlFlexible Is TabControl Then
                 If cntlFlexible.Enabled Then SaveTabData(cntlFlexible)
+            ElseIf blnModifyRecord And Not colLoadedPages.Contains(ctlTabPage) Then
+                ' A reopened account's page that was never loaded is not sent, so its sections
+                ' keep what the record holds.
             ElseIf TypeOf cntlFlexible Is GroupBox Then
                 ' Inside a group box only asset, investment and retirement controls are saved. Any
                 ' other control placed in a group box is ignored.
