@@ -621,8 +621,10 @@ Partial Public Class MainForm
 
         ClearObjects()
 
-        ' Returns to the first page so the next entry starts from the beginning.
+        ' Returns to the first page so the next entry starts from the beginning, and navigation
+        ' from the outermost tab control.
         tbcContacts.SelectedIndex = 0
+        objGlobalTabControl = tbcContacts
         strActiveTab = "tbpAccountDetail"
 
         Cursor.Current = Cursors.Default
@@ -679,6 +681,7 @@ Partial Public Class MainForm
             ' the retrieved account.
             blnModifyRecord = True
             strActiveTab = "tbpAccountDetail"
+            objGlobalTabControl = tbcContacts
 
             ' TabControl.Controls holds only TabPage objects, so the loop variable type fits. If
             ' no page has the matching name, nothing is loaded and the pages stay disabled.

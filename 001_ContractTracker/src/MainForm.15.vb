@@ -168,23 +168,26 @@ Partial Public Class MainForm
         End If
 
 
+        Dim intStart As Integer = objTabControl.SelectedIndex
+
         ' intFactor sets direction and step size: negative moves back, positive moves forward. For
         ' example, index 2 with intFactor 1 becomes 3.
         objTabControl.SelectedIndex += intFactor
 
-        ' Disabled pages are skipped. Reaching either end while skipping hands navigation up to
-        ' the parent tab set.
+        ' Disabled pages are skipped. A disabled page at either end puts back the page moved from
+        ' and hands navigation up to the parent tab set.
         While objTabControl.SelectedTab.Enabled = False
-
-            objTabControl.SelectedIndex += intFactor
 
             If objTabControl.SelectedIndex = intFirst Or objTabControl.SelectedIndex = intLast Then
 
+                objTabControl.SelectedIndex = intStart
 
                 'Check to see if we can go to the next level tab control
                 GetNextTabControl(objTabControl)
                 Exit While
             End If
+
+            objTabControl.SelectedIndex += intFactor
 
         End While
 

@@ -147,6 +147,7 @@ Partial Class Associate
     '
     'btnRemove
     '
+    Me.btnRemove.Enabled = False
     Me.btnRemove.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.btnRemove.Location = New System.Drawing.Point(440, 192)
     Me.btnRemove.Name = "btnRemove"
@@ -156,6 +157,7 @@ Partial Class Associate
     '
     'btnEdit
     '
+    Me.btnEdit.Enabled = False
     Me.btnEdit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.btnEdit.Location = New System.Drawing.Point(264, 192)
     Me.btnEdit.Name = "btnEdit"

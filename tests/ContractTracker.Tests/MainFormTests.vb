@@ -48,6 +48,26 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("Corporation", "tbpAssociates")>
+    <InlineData("Joint - Tenant by Entirety", "tbpSpouse")>
+    Public Sub MoveNextShowsOnlyEnabledPagesToTheEnd(ByVal strType As String, ByVal strLastNamesPage As String)
+        StartProgram("new.xml")
+        Using frmMain As MainForm = StartAccount(strType)
+            Dim shown As New List(Of String)
+            For intPress As Integer = 1 To 60
+                frmMain.btnContactMovenext.PerformClick()
+                Dim tbcPages As TabControl = frmMain.tbcContacts
+                While tbcPages IsNot Nothing
+                    Assert.True(tbcPages.SelectedTab.Enabled, tbcPages.SelectedTab.Name)
+                    shown.Add(tbcPages.SelectedTab.Name)
+                    tbcPages = tbcPages.SelectedTab.Controls.OfType(Of TabControl)().FirstOrDefault()
+                End While
+            Next
+            Assert.Contains(strLastNamesPage, shown)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ZipCodeFillsCityAndStateOnTheAddressPage()
         StartProgram("new.xml")

@@ -115,11 +115,12 @@ Friend Module TestProgram
     End Sub
 
     ''' <summary>
-    ''' Clicks a tab of the wizard's top row, as a user moves to another page.
+    ''' Clicks a tab of the wizard, as a user moves to another page.
     ''' </summary>
-    Friend Sub ClickTab(ByVal frmMain As MainForm, ByVal tbpPage As TabPage)
-        frmMain.tbcContacts.SelectedTab = tbpPage
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frmMain.tbcContacts, {EventArgs.Empty})
+    Friend Sub ClickTab(ByVal tbpPage As TabPage)
+        Dim tbcPages As TabControl = tbpPage.Parent
+        tbcPages.SelectedTab = tbpPage
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tbcPages, {EventArgs.Empty})
         ShowControl(tbpPage)
     End Sub
 
