@@ -1,5 +1,6 @@
 using System;
 using System.ComponentModel;
+using System.Globalization;
 
 namespace Bridelio.Controls
 {
@@ -135,14 +136,16 @@ namespace Bridelio.Controls
                     string msg = "The Value property is not accessible when the contents are invalid.";
                     throw new InvalidOperationException(msg);
                 }
-                double val = Convert.ToDouble(Text);
+                double val = Convert.ToDouble(Text, CultureInfo.InvariantCulture);
                 return val;
             }
             set
             {
                 // A value whose text fails the full pattern is refused. For example, 2.5 under
                 // Integer, -3 under Natural, and NaN under every type.
-                string s = value.ToString();
+                string s = value.ToString("R", CultureInfo.InvariantCulture);
+                if (s.Contains("E"))
+                    s = value.ToString("0." + new string('#', 340), CultureInfo.InvariantCulture);
                 if (!ValidateString(s, true))
                 {
                     string msg = "The value specified is invalid based on the current number type.";
