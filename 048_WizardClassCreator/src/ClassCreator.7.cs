@@ -240,6 +240,7 @@ namespace WizardClassCreator
 						// The switch only admits "6", so i is always 0 here and every beneficiary
 						// answer goes to Items[0].
 						i=Convert.ToInt32(item.AttrData)-6;
+						petuna.AcctType[loc].Names.CheckForItem("BeneficiaryName",i);
 						((WizardXMLBinary.BeneficiaryName)petuna.AcctType[loc].Names.Items[i]).MemberID = Convert.ToInt32(item.AttrData);
 						((WizardXMLBinary.BeneficiaryName)petuna.AcctType[loc].Names.Items[i]).MemberIDSpecified = true;
 						// Beneficiaries add relationship and share fields on top of the shared
@@ -349,6 +350,7 @@ namespace WizardClassCreator
 						// The switch only admits "12", so i is always 0 and associate answers also
 						// target Items[0].
 						i=Convert.ToInt32(item.AttrData)-12;
+						petuna.AcctType[loc].Names.CheckForItem("AssociatesName",i);
 						((WizardXMLBinary.AssociatesName)(petuna.AcctType[loc].Names.Items[i])).MemberID = Convert.ToInt32(item.AttrData);
 						((WizardXMLBinary.AssociatesName)(petuna.AcctType[loc].Names.Items[i])).MemberIDSpecified = true;
 						switch (item.CtrlTagName)
