@@ -143,10 +143,10 @@ namespace WizardClassCreator
 					}
 					break;
 				case "6": //Beneficiaries
-					// Only "6" reaches this branch, so i4 is always 0. The cast reads
-					// Names.Items[0] as it already stands, with no CheckForItem call before it, so
-					// that slot must already hold a BeneficiaryName.
+					// Only "6" reaches this branch, so i4 is always 0. CheckForItem runs before
+					// the cast so that Names.Items[0] exists as a BeneficiaryName.
 					int i4 = Convert.ToInt32(obj.AttrData) - 6;
+					petuna.AcctType[loc].Names.CheckForItem("BeneficiaryName",i4);
 					((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).MemberID = Convert.ToInt32(obj.AttrData);
 					((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).MemberIDSpecified = true;
 					switch(obj.CtrlTagName)
@@ -207,10 +207,10 @@ namespace WizardClassCreator
 					}
 					break;
 				case "12": //AssociateName
-					// Only "12" reaches this branch, so i5 is always 0. The cast reads
-					// Names.Items[0] with no CheckForItem call before it, so that slot must
-					// already hold an AssociatesName.
+					// Only "12" reaches this branch, so i5 is always 0. CheckForItem runs before
+					// the cast so that Names.Items[0] exists as an AssociatesName.
 					int i5 = Convert.ToInt32(obj.AttrData) - 12;
+					petuna.AcctType[loc].Names.CheckForItem("AssociatesName",i5);
 					((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).MemberID = Convert.ToInt32(obj.AttrData);
 					((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).MemberIDSpecified = true;
 					switch(obj.CtrlTagName)
