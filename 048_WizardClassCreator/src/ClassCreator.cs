@@ -44,7 +44,7 @@ namespace WizardClassCreator
 			// If AddNewAcctType does not produce a matching entry, this loop never ends.
 			while(Found == false)
 			{
-				for (int i = 0; i < this.petuna.AcctType.Length; i++)
+				for (int i = 0; this.petuna.AcctType != null && i < this.petuna.AcctType.Length; i++)
 				{
 					if(this.petuna.AcctType[i].AccountNumber == AccountNumber)
 					{

@@ -52,6 +52,8 @@ namespace WizardXMLBinary
 		/// <returns>The loc in the array where the acct type is.</returns>
 		public int AddNewAcctType(string AccountNumber)
 		{
+			if (this.AcctType == null)
+				this.AcctType = new PetunaAcctType[0];
 			PetunaAcctType[] atype = new PetunaAcctType[this.AcctType.Length + 1];
 			this.AcctType.CopyTo(atype,0);
 			atype[this.AcctType.Length] = new PetunaAcctType(AccountNumber);
@@ -64,6 +66,8 @@ namespace WizardXMLBinary
 		/// </summary>
 		public int AddNewAcctType(string AccountID, string AccountNumber)
 		{
+			if (this.AcctType == null)
+				this.AcctType = new PetunaAcctType[0];
 			PetunaAcctType[] atype = new PetunaAcctType[this.AcctType.Length + 1];
 			this.AcctType.CopyTo(atype,0);
 			atype[this.AcctType.Length] = new PetunaAcctType(AccountID, AccountNumber);
@@ -76,6 +80,8 @@ namespace WizardXMLBinary
 		/// </summary>
 		public void ClearPetuna()
 		{
+			if (this.AcctType == null)
+				this.AcctType = new PetunaAcctType[0];
 			foreach(PetunaAcctType acctType in this.AcctType)
 				acctType.Clear();
 
