@@ -64,11 +64,12 @@ namespace WizardXMLBinary
 		}
 
 		/// <summary>
-		/// IsSecondToDie is not reset here, so it keeps its value after Clear.
+		/// IsSecondToDie is reset here along with the other fields.
 		/// </summary>
 		public void Clear()
 		{
 			this.Life = false;
+			this.IsSecondToDie = false;
 			this.LongTermCare = false;
 			this.Disability.Clear();
 			this.InsuranceOther.Clear();
@@ -298,7 +299,7 @@ namespace WizardXMLBinary
 		public void Clear()
 		{
 			this.TemporaryAddress.Clear();
-			System.Array.Clear(this.DuplicateCopies, 0, this.DuplicateCopies.Length);
+			if (this.DuplicateCopies != null) System.Array.Clear(this.DuplicateCopies, 0, this.DuplicateCopies.Length);
 			// Replaced with an empty array, never null, so the list methods keep working after
 			// Clear.
 			this.DuplicateCopies = new DuplicateCopy[0];
