@@ -135,11 +135,11 @@ Partial Public Class MainForm
                 End If
                 ' From here on, saves and queue work use the newly entered account number.
                 strAccountNumber = strAccount
-                ' The queue is opened and serialized only the first time an account number is
+                ' The queue is opened and read only the first time an account number is
                 ' taken. Later changes of number reuse the open queue.
                 If Not blnQueueOpen Then
                     OpenXMLQueue()
-                    SerializeQueue()
+                    DeserializeQueue()
                 End If
                 ManageTabs(objTab)
             End If

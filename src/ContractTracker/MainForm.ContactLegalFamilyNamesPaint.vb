@@ -719,10 +719,10 @@ Partial Public Class MainForm
             ClearObjects()
             blnClearTabs = False
 
-            ' The queue is reopened and serialized only in this branch. When blnClearTabs is
+            ' The queue is reopened and read only in this branch. When blnClearTabs is
             ' False, the in-memory queue is left as it was before the dialog.
             OpenXMLQueue()
-            SerializeQueue()
+            DeserializeQueue()
         End If
 
     End Sub

@@ -31,7 +31,7 @@ Partial Public Class MainForm
             If objInfo.Length > 0 Then
 
                 Call OpenXMLQueue()
-                Call SerializeQueue()
+                Call DeserializeQueue()
 
             End If
 

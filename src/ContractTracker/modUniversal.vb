@@ -49,7 +49,7 @@ Module modUniversal
         blnQueueOpen = True
     End Sub
 
-    Public Sub SerializeQueue()
+    Public Sub DeserializeQueue()
         Try
             ' This uses the same three-way format choice as SaveXMLQueue. Errors here are
             ' discarded, and only save errors reach ErrorLog.
