@@ -6,11 +6,11 @@ namespace WizardClassCreator
 	/// </summary>
 	internal static class LookupTables
 	{
-		public static Hashtable LookupTable10;
-		public static Hashtable LookupTable11;
-		public static Hashtable LookupTable12;
-		public static Hashtable LookupTable13;
-		public static Hashtable LookupTable14;
-		public static Hashtable LookupTable15;
+		public static Hashtable DuplicateCopyJointTags;
+		public static Hashtable DuplicateCopyPrimaryTags;
+		public static Hashtable EmploymentJointTags;
+		public static Hashtable EmploymentPrimaryTags;
+		public static Hashtable AttorneyJointTags;
+		public static Hashtable AttorneyPrimaryTags;
 	}
 }
