@@ -86,190 +86,190 @@ namespace WizardClassCreator
 				case "2": case "3": case "4": case "5": //SpouseHolder
 					// The member ID maps onto a slot in Names.Items: "2" goes to slot 0 and "5"
 					// goes to slot 3.
-					int i3 = Convert.ToInt32(obj.AttrData) -2;
-					// CheckForItem runs before any cast so that slot i3 exists as a
+					int holderSlot = Convert.ToInt32(obj.AttrData) -2;
+					// CheckForItem runs before any cast so that holderSlot exists as a
 					// SpouseHolderName. The cast on the next lines depends on that type being in
 					// that slot.
-					petuna.AcctType[loc].Names.CheckForItem("SpouseHolderName",i3);
-					((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).MemberID = Convert.ToInt32(obj.AttrData);
-					((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).MemberIDSpecified = true;
+					petuna.AcctType[loc].Names.CheckForItem("SpouseHolderName",holderSlot);
+					((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).MemberID = Convert.ToInt32(obj.AttrData);
+					((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).MemberIDSpecified = true;
 					switch(obj.CtrlTagName)
 					{
 						case "FirstName":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Name.FirstName = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Name.FirstName = obj.ElementData;
 							break;
 						case "MiddleInitial":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Name.MiddleInitial = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Name.MiddleInitial = obj.ElementData;
 							break;
 						case "LastName":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Name.LastName = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Name.LastName = obj.ElementData;
 							break;
 						case "Suffix":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Name.Suffix = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Name.Suffix = obj.ElementData;
 							break;
 						case "Addr1":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.Addr1 = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.Addr1 = obj.ElementData;
 							break;
 						case "Addr2":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.Addr2 = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.Addr2 = obj.ElementData;
 							break;
 						case "City":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.City = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.City = obj.ElementData;
 							break;
 						case "State":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.StateCountry = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.StateCountry = obj.ElementData;
 							break;
 						case "ZipCode":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.ZipCode = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.ZipCode = obj.ElementData;
 							break;
 						case "Apt":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.Apt = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.Apt = obj.ElementData;
 							break;
 						case "CountryOfResidence":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).Address.CountryOfResidence = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).Address.CountryOfResidence = obj.ElementData;
 							break;
 						case "CountryOfCitizenship":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).CountryOfCitizenship = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).CountryOfCitizenship = obj.ElementData;
 							break;
 						case "DateOfBirth":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).DateOfBirth = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).DateOfBirth = obj.ElementData;
 							break;
 						case "TaxType":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).SSNTaxID.TaxType = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).SSNTaxID.TaxType = obj.ElementData;
 							break;
 						case "TaxNumber":
-							((SpouseHolderName)petuna.AcctType[loc].Names.Items[i3]).SSNTaxID.TaxNumber = obj.ElementData;
+							((SpouseHolderName)petuna.AcctType[loc].Names.Items[holderSlot]).SSNTaxID.TaxNumber = obj.ElementData;
 							break;
 					}
 					break;
 				case "6": //Beneficiaries
-					// Only "6" reaches this branch, so i4 is always 0. CheckForItem runs before
+					// Only "6" reaches this branch, so beneficiarySlot is always 0. CheckForItem runs before
 					// the cast so that Names.Items[0] exists as a BeneficiaryName.
-					int i4 = Convert.ToInt32(obj.AttrData) - 6;
-					petuna.AcctType[loc].Names.CheckForItem("BeneficiaryName",i4);
-					((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).MemberID = Convert.ToInt32(obj.AttrData);
-					((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).MemberIDSpecified = true;
+					int beneficiarySlot = Convert.ToInt32(obj.AttrData) - 6;
+					petuna.AcctType[loc].Names.CheckForItem("BeneficiaryName",beneficiarySlot);
+					((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).MemberID = Convert.ToInt32(obj.AttrData);
+					((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).MemberIDSpecified = true;
 					switch(obj.CtrlTagName)
 					{
 						case "FirstName":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Name.FirstName = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Name.FirstName = obj.ElementData;
 							break;
 						case "MiddleInitial":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Name.MiddleInitial = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Name.MiddleInitial = obj.ElementData;
 							break;
 						case "LastName":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Name.LastName = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Name.LastName = obj.ElementData;
 							break;
 						case "Suffix":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Name.Suffix = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Name.Suffix = obj.ElementData;
 							break;
 						case "Addr1":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.Addr1 = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.Addr1 = obj.ElementData;
 							break;
 						case "Addr2":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.Addr2 = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.Addr2 = obj.ElementData;
 							break;
 						case "City":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.City = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.City = obj.ElementData;
 							break;
 						case "State":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.StateCountry = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.StateCountry = obj.ElementData;
 							break;
 						case "ZipCode":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.ZipCode = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.ZipCode = obj.ElementData;
 							break;
 						case "Apt":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.Apt = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.Apt = obj.ElementData;
 							break;
 						case "CountryOfResidence":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Address.CountryOfResidence = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Address.CountryOfResidence = obj.ElementData;
 							break;
 						case "TaxType":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).SSNTaxID.TaxType = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).SSNTaxID.TaxType = obj.ElementData;
 							break;
 						case "TaxNumber":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).SSNTaxID.TaxNumber = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).SSNTaxID.TaxNumber = obj.ElementData;
 							break;
 						case "DateOfBirth":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).DateOfBirth = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).DateOfBirth = obj.ElementData;
 							break;
 						case "Relationship":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).Relationship = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).Relationship = obj.ElementData;
 							break;
 						// The wizard tag TypeOfRelationship is stored in the TypeOfBeneficiary
 						// property.
 						case "TypeOfRelationship":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).TypeOfBeneficiary = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).TypeOfBeneficiary = obj.ElementData;
 							break;
 						case "SharePercentage":
-							((BeneficiaryName)petuna.AcctType[loc].Names.Items[i4]).SharePercentage = obj.ElementData;
+							((BeneficiaryName)petuna.AcctType[loc].Names.Items[beneficiarySlot]).SharePercentage = obj.ElementData;
 							break;
 					}
 					break;
 				case "12": //AssociateName
-					// Only "12" reaches this branch, so i5 is always 0. CheckForItem runs before
+					// Only "12" reaches this branch, so associateSlot is always 0. CheckForItem runs before
 					// the cast so that Names.Items[0] exists as an AssociatesName.
-					int i5 = Convert.ToInt32(obj.AttrData) - 12;
-					petuna.AcctType[loc].Names.CheckForItem("AssociatesName",i5);
-					((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).MemberID = Convert.ToInt32(obj.AttrData);
-					((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).MemberIDSpecified = true;
+					int associateSlot = Convert.ToInt32(obj.AttrData) - 12;
+					petuna.AcctType[loc].Names.CheckForItem("AssociatesName",associateSlot);
+					((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).MemberID = Convert.ToInt32(obj.AttrData);
+					((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).MemberIDSpecified = true;
 					switch(obj.CtrlTagName)
 					{
 						case "FirstName":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Name.FirstName = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Name.FirstName = obj.ElementData;
 							break;
 						case "MiddleInitial":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Name.MiddleInitial = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Name.MiddleInitial = obj.ElementData;
 							break;
 						case "LastName":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Name.LastName = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Name.LastName = obj.ElementData;
 							break;
 						case "Suffix":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Name.Suffix = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Name.Suffix = obj.ElementData;
 							break;
 						case "Addr1":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.Addr1 = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.Addr1 = obj.ElementData;
 							break;
 						case "Addr2":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.Addr2 = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.Addr2 = obj.ElementData;
 							break;
 						case "City":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.City = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.City = obj.ElementData;
 							break;
 						case "State":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.StateCountry = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.StateCountry = obj.ElementData;
 							break;
 						case "ZipCode":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.ZipCode = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.ZipCode = obj.ElementData;
 							break;
 						case "Apt":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.Apt = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.Apt = obj.ElementData;
 							break;
 						case "CountryOfResidence":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).Address.CountryOfResidence = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).Address.CountryOfResidence = obj.ElementData;
 							break;
 						case "TaxType":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).SSNTaxID.TaxType = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).SSNTaxID.TaxType = obj.ElementData;
 							break;
 						case "TaxNumber":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).SSNTaxID.TaxNumber = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).SSNTaxID.TaxNumber = obj.ElementData;
 							break;
 						// Associates are the only branch here that takes phone numbers. The
 						// primary, spouse and beneficiary branches ignore these tags.
 						case "Home":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).PhoneNumber.Home = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).PhoneNumber.Home = obj.ElementData;
 							break;
 						case "Work":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).PhoneNumber.Work = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).PhoneNumber.Work = obj.ElementData;
 							break;
 						case "WorkExt":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).PhoneNumber.WorkExt = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).PhoneNumber.WorkExt = obj.ElementData;
 							break;
 						case "Mobile":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).PhoneNumber.Mobile = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).PhoneNumber.Mobile = obj.ElementData;
 							break;
 						case "Fax":
-							((AssociatesName)petuna.AcctType[loc].Names.Items[i5]).PhoneNumber.Fax = obj.ElementData;
+							((AssociatesName)petuna.AcctType[loc].Names.Items[associateSlot]).PhoneNumber.Fax = obj.ElementData;
 							break;
 					}
 
