@@ -11,6 +11,41 @@ namespace WizardSerializer
 {
 	public class Serializer
 	{
+		private sealed class PetunaBinder : SerializationBinder
+		{
+			public override System.Type BindToType(string assemblyName, string typeName)
+			{
+				System.Type type = System.Type.GetType(typeName + ", " + assemblyName);
+				if (type == null || !IsAllowed(type))
+					throw new SerializationException("Unexpected type in wizard file: " + typeName);
+				return type;
+			}
+			private static bool IsAllowed(System.Type type)
+			{
+				if (type.IsArray)
+					return IsAllowed(type.GetElementType());
+				if (type.Assembly == typeof(WizardXMLBinary.Petuna).Assembly)
+					return true;
+				if (type.IsPrimitive || type.IsEnum || type == typeof(string) || type == typeof(decimal) ||
+					type == typeof(DateTime) || type == typeof(TimeSpan) || type == typeof(Guid))
+					return true;
+				if (type.IsGenericType && type.GetGenericTypeDefinition() == typeof(Nullable<>))
+					return IsAllowed(type.GetGenericArguments()[0]);
+				if (type.Namespace == "System.Collections" || type.Namespace == "System.Collections.Generic")
+				{
+					if (type.IsGenericType)
+					{
+						foreach (System.Type arg in type.GetGenericArguments())
+						{
+							if (!IsAllowed(arg))
+								return false;
+						}
+					}
+					return true;
+				}
+				return false;
+			}
+		}
 		public static void XMLSerialize(string strFileName, WizardXMLBinary.Petuna petuna)
 		{
 			TextWriter writer = null;
@@ -89,6 +124,7 @@ namespace WizardSerializer
 			try
 			{				
 				SoapFormatter soapFormatter = new SoapFormatter();
+				soapFormatter.Binder = new PetunaBinder();
 				petuna = (WizardXMLBinary.Petuna)soapFormatter.Deserialize(stream);					
 			}
 			catch(SerializationException e)
@@ -130,6 +166,7 @@ namespace WizardSerializer
 			try
 			{				
 				BinaryFormatter binFormatter = new BinaryFormatter();
+				binFormatter.Binder = new PetunaBinder();
 				petuna = (WizardXMLBinary.Petuna)binFormatter.Deserialize(stream);								
 			}
 			catch (SerializationException e)
