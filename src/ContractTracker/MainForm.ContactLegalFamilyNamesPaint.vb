@@ -712,6 +712,7 @@ Partial Public Class MainForm
         objMaint = New Maintenance
 
         objMaint.ShowDialog()
+        objMaint.Dispose()
 
         ' blnClearTabs is read only after the dialog has closed. It is reset here so the next
         ' Maintenance run does not clear the form again without a new request.
