@@ -27,9 +27,8 @@ Partial Public Class MainForm
                 strAccountType = AccountInfo1.AccountType
                 Select Case strAccountType
                     Case "Individual", "Sole Proprietorship"
-                        ' Only this branch turns the transactions tab off, and only Trust turns it
-                        ' on. All other branches leave it as it was, so it stays on after
-                        ' switching from Trust to a joint or IRA type.
+                        ' Every listed type except Trust turns the transactions tab off, and only
+                        ' Trust turns it on.
                         FlipTransactions(False)
                         FlipNames(True)
                         ' Every branch sets the primary caption, so this label never carries over
@@ -53,11 +52,13 @@ Partial Public Class MainForm
                         FlipRetirement(True)
                         FlipOutsideAssets(True)
                     Case "Joint - Tenant by Entirety"
+                        FlipTransactions(False)
                         FlipNames(True)
                         SetPrimaryName("Primary")
                         ' Tenant by entirety uses the spouse page as the second owner and keeps
                         ' the Holder2–4 pages off.
                         FlipSpouse(True)
+                        SetSpouseName("Spouse")
                         FlipJointTabs(False)
                         FlipBeneficiary(False)
                         FlipAssociates(False)
@@ -75,6 +76,7 @@ Partial Public Class MainForm
                         FlipRetirement(True)
                         FlipOutsideAssets(True)
                     Case "Joint - Tenants in Common", "Joint with Right of Survivorship"
+                        FlipTransactions(False)
                         FlipNames(True)
                         SetPrimaryName("Primary")
                         FlipSpouse(False)
@@ -97,6 +99,7 @@ Partial Public Class MainForm
                         FlipRetirement(True)
                         FlipOutsideAssets(True)
                     Case "IRA - Beneficiary", "IRA - Roth", "IRA - Sep", "IRA - Traditional"
+                        FlipTransactions(False)
                         FlipNames(True)
                         SetPrimaryName("Primary")
                         FlipSpouse(False)
@@ -117,6 +120,7 @@ Partial Public Class MainForm
                         FlipRetirement(True)
                         FlipOutsideAssets(True)
                     Case "Custodian/UTTMA", "Guardianship"
+                        FlipTransactions(False)
                         FlipNames(True)
                         ' The primary page holds the minor. The spouse page is reused for the
                         ' guardian or custodian, so its caption is changed here.
@@ -147,8 +151,8 @@ Partial Public Class MainForm
                         FlipOutsideAssets(True)
                     Case "Partnership", "Non-Profit/Religious", "Investment Club", "Estate", "Trust", "LLC", "Corporation"
                         ' Trust is the only entity type that turns on the transactions tab. The
-                        ' other entity types leave it unchanged.
-                        If strAccountType = "Trust" Then FlipTransactions(True)
+                        ' other entity types turn it off.
+                        FlipTransactions(strAccountType = "Trust")
                         FlipNames(True)
                         ' The caption becomes the account type itself, e.g. "LLC" or "Estate".
                         SetPrimaryName(strAccountType)
@@ -447,8 +451,8 @@ Partial Public Class MainForm
         End Sub
 
         ''' <summary>
-        ''' Only the custodian and guardianship branch sets this caption. It keeps that text after
-        ''' switching to another account type.
+        ''' The custodian and guardianship branch and the tenant by entirety branch set this
+        ''' caption. Other account types keep the spouse page off.
         ''' </summary>
         Private Sub SetSpouseName(ByVal strName As String)
             tbpSpouse.Text = strName
