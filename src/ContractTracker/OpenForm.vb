@@ -154,6 +154,16 @@ Public Class OpenForm
                 Exit Sub
             End If
         Else
+            If cboOpenFile.Text.Length = 0 Then
+                MessageBox.Show("You must first select a file to open.", "File not specified.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                cboOpenFile.Focus()
+                Exit Sub
+            End If
+            If Not rdoAddAccount.Checked AndAlso lstAccounts.SelectedItem Is Nothing Then
+                MessageBox.Show("You must select an account to edit.", "Account not selected.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                lstAccounts.Focus()
+                Exit Sub
+            End If
             SaveFileInformation(cboOpenFile.Text)
             If Not rdoAddAccount.Checked Then
                 ' In edit mode the account comes from the current list selection.
