@@ -378,7 +378,7 @@ Public Class AccountInfo
 	End Sub
 
 	Public Sub GetSSNTypeList(ByVal strSSNType As String)
-		SSN.GetSSNTypeList("")
+		SSN.GetSSNTypeList(strSSNType)
 
 	End Sub
 
@@ -579,7 +579,7 @@ Public Class AccountInfo
 			End If
 		Next
 
-		If strLookupValue = "" Then
+		If cboControl.Items.Count > 0 AndAlso (strLookupValue = "" OrElse intCount = cboControl.Items.Count) Then
 			'Load a Default Blank Value
 			cboControl.SelectedIndex = 0
 		End If
