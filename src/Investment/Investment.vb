@@ -23,9 +23,11 @@ Partial Public Class Investment
 
     Public WriteOnly Property FontBold() As Boolean
         Set(ByVal Value As Boolean)
-            lblTimeFrame.Font = New Font(lblTimeFrame.Font, FontStyle.Regular)
-            cboTimeFrame.Font = New Font(cboTimeFrame.Font, FontStyle.Regular)
-            txtOther.Font = New Font(txtOther.Font, FontStyle.Regular)
+            Dim fsStyle As FontStyle = FontStyle.Regular
+            If Value Then fsStyle = FontStyle.Bold
+            lblTimeFrame.Font = New Font(lblTimeFrame.Font, fsStyle)
+            cboTimeFrame.Font = New Font(cboTimeFrame.Font, fsStyle)
+            txtOther.Font = New Font(txtOther.Font, fsStyle)
         End Set
     End Property
 
@@ -263,8 +265,11 @@ Partial Public Class Investment
                     Exit Sub
                 End If
             Next
-            If strLookupValue = "" AndAlso .Items.Count > 0 Then
-                .SelectedIndex = 0
+            If strLookupValue = "" Then
+                If .Items.Count > 0 Then .SelectedIndex = 0
+            Else
+                .SelectedIndex = -1
+                .Text = strLookupValue
             End If
         End With
     End Sub
