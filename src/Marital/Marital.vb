@@ -260,7 +260,7 @@ Public Class Marital
     End Sub
     Public Sub GetSSNTypeList(ByVal strSSNType As String)
         With SSN
-            .GetSSNTypeList("")
+            .GetSSNTypeList(strSSNType)
             .FontBold = False
         End With
     End Sub
@@ -483,10 +483,13 @@ end_proc:
                 Exit Sub
             End If
         Next
-        ' With no match, a non-empty lookup leaves the last item tried selected, and an empty
-        ' one goes back to item 0.
+        ' With no match, a non-empty lookup is shown as it was saved, and an empty one goes back
+        ' to item 0.
         If strLookupValue = "" Then
-            cboControl.SelectedIndex = 0
+            If cboControl.Items.Count > 0 Then cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
         End If
     End Sub
 End Class
