@@ -221,8 +221,10 @@ Public Class Employment
     End Sub
 
     Private Sub optUnemployed_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optUnemployed.CheckedChanged
-        If optUnemployed.Checked Then Employment = "Unemployed"
-        Me.FlipEmploymentValues(DirectCast(sender, System.Windows.Forms.RadioButton))
+        If optUnemployed.Checked Then
+            Employment = "Unemployed"
+            Me.FlipEmploymentValues(DirectCast(sender, System.Windows.Forms.RadioButton))
+        End If
     End Sub
 
     Private Sub optOther_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optOther.CheckedChanged
@@ -512,8 +514,13 @@ Public Class Employment
             End If
         Next
         ' An empty value falls back to the first item, the same item FlipEmploymentValues and
-        ' ClearControls select.
-        If strLookupValue = "" Then cboControl.SelectedIndex = 0
+        ' ClearControls select. A value not in the list is shown as it was saved.
+        If strLookupValue = "" Then
+            If cboControl.Items.Count > 0 Then cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
+        End If
     End Sub
 
 #End Region
