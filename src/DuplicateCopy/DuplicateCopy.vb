@@ -19,6 +19,7 @@ Public Class DuplicateCopy
     ''' exists for callers.
     ''' </summary>
     Private blnAlreadyLoaded As Boolean = False
+    Private lsiEditing As ListViewItem
 
     Public Property AlreadyLoaded() As Boolean
         Get
@@ -43,47 +44,47 @@ Public Class DuplicateCopy
         Get
             ' Sub item indexes 0 to 8 follow the designer column order. An index outside the list
             ' throws.
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(0).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(0).Text
         End Get
     End Property
     Public ReadOnly Property Address1(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(1).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(1).Text
         End Get
     End Property
     Public ReadOnly Property Address2(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(2).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(2).Text
         End Get
     End Property
     Public ReadOnly Property Zip(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(3).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(3).Text
         End Get
     End Property
     Public ReadOnly Property City(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(4).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(4).Text
         End Get
     End Property
     Public ReadOnly Property State(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(5).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(5).Text
         End Get
     End Property
     Public ReadOnly Property Confirm(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(6).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(6).Text
         End Get
     End Property
     Public ReadOnly Property Statement(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(7).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(7).Text
         End Get
     End Property
     Public ReadOnly Property Proxy(ByVal intListItem As Integer) As String
         Get
-            Return lsvDuplicate.Items.Item(intListItem).SubItems(8).ToString
+            Return lsvDuplicate.Items.Item(intListItem).SubItems(8).Text
         End Get
     End Property
 #End Region
@@ -170,7 +171,8 @@ Public Class DuplicateCopy
 
     Private Sub lsvDuplicate_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsvDuplicate.DoubleClick
         ' Loads the clicked row into the editors and switches the buttons to edit mode.
-        With lsvDuplicate.SelectedItems(0)
+        lsiEditing = lsvDuplicate.SelectedItems(0)
+        With lsiEditing
 
             txtFirst.Text = .Text.ToString
             txtAddress1.Text = .SubItems(1).Text
@@ -224,8 +226,8 @@ Public Class DuplicateCopy
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
 
         If lsvDuplicate.SelectedItems.Count = 0 Then Exit Sub
-        ' Only the first selected row is removed.
-        Dim Index As Integer = lsvDuplicate.SelectedItems(0).Index
+        ' The row loaded by the double-click is removed.
+        Dim Index As Integer = lsiEditing.Index
         lsvDuplicate.Items(Index).Remove()
         ClearFields()
         ButtonState(False)
@@ -235,9 +237,9 @@ Public Class DuplicateCopy
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
 
         If lsvDuplicate.SelectedItems.Count = 0 Then Exit Sub
-        ' Writes the editors back into the selected row in place; sub items 1 to 8 must already
-        ' exist, as btnAdd and RetrieveArrayList create them.
-        With lsvDuplicate.SelectedItems(0)
+        ' Writes the editors back into the double-clicked row in place; sub items 1 to 8 must
+        ' already exist, as btnAdd and RetrieveArrayList create them.
+        With lsiEditing
             .Text = txtFirst.Text
             .SubItems(1).Text = txtAddress1.Text
             .SubItems(2).Text = txtAddress2.Text
