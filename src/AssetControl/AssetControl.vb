@@ -32,8 +32,8 @@ Public Class AssetControl
 
     Public WriteOnly Property FontBold() As Boolean
         Set(ByVal Value As Boolean)
-            txtWhere.Font = New Drawing.Font(txtWhere.Font, FontStyle.Regular)
-            cboAmount.Font = New Drawing.Font(cboAmount.Font, FontStyle.Regular)
+            txtWhere.Font = New Drawing.Font(txtWhere.Font, If(Value, FontStyle.Bold, FontStyle.Regular))
+            cboAmount.Font = New Drawing.Font(cboAmount.Font, If(Value, FontStyle.Bold, FontStyle.Regular))
         End Set
     End Property
 
@@ -197,14 +197,17 @@ Public Class AssetControl
         Dim intRowCount As Integer = 0
         For intRowCount = 0 To cboControl.Items.Count - 1
             ' Each candidate is selected in turn, so SelectedIndexChanged fires and Amount follows
-            ' every step. If a non-empty value finds no match, the last item stays selected.
+            ' every step. A non-empty value with no match is shown as it was saved.
             cboControl.SelectedIndex = intRowCount
             If cboControl.Text = strLookupValue Then
                 Exit Sub
             End If
         Next
         If strLookupValue = "" Then
-            cboControl.SelectedIndex = 0
+            If cboControl.Items.Count > 0 Then cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
         End If
     End Sub
 
