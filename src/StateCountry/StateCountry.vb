@@ -54,13 +54,15 @@ Public Class StateCountry
         Set(ByVal Value As String)
             ' The previous value is kept so that it can be put back when the match sets
             ' blnItFailed.
+            Dim strPrevious As String = strStateCountry
             strTempStateCountry = strStateCountry
             strStateCountry = Value
             ' Matching runs only while RunMatch is True. A code match or a miss clears it, so
             ' the host must set it again before the next assignment.
             If RunMatch Then
+                blnItFailed = False
                 Call MatchingListValue()
-                If blnItFailed Then strStateCountry = strTempStateCountry
+                If blnItFailed Then strStateCountry = strPrevious
             End If
         End Set
     End Property
@@ -214,11 +216,12 @@ Public Class StateCountry
             End If
         End If
         If blnLoadCountry Then
+            Dim intCountryStart As Integer = cboStateCountry.Items.Count
             LoadComboBox("country.xml", cboStateCountry)
             If Not blnState Then 'If Not state was passed in then try to look for the country
-                ' The search starts at index 51, so entries 0 to 50 are skipped. This reaches
-                ' the countries only when states.xml has loaded 51 rows ahead of them.
-                LookUp(strState, cboStateCountry, 51)
+                ' The search starts where the countries begin, after any states loaded
+                ' ahead of them.
+                LookUp(strState, cboStateCountry, intCountryStart)
             End If
         End If
     End Sub
