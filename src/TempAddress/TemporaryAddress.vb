@@ -389,7 +389,12 @@ Public Class TemporaryAddress
             Next
 
             'Else set the first item in the combobox to display
-            If strLookupValue = "" Then .SelectedIndex = 0
+            If strLookupValue = "" Then
+                If .Items.Count > 0 Then .SelectedIndex = 0
+            Else
+                .SelectedIndex = -1
+                .Text = strLookupValue
+            End If
         End With
 
     End Sub
