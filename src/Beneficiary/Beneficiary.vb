@@ -212,7 +212,7 @@ Public Class Beneficiary
 
 #Region "SSNTypeList"
     Public Sub GetSSNTypeList(ByVal strSSNType As String)
-        Ssn1.GetSSNTypeList("")
+        Ssn1.GetSSNTypeList(strSSNType)
     End Sub
 #End Region
 #End Region
