@@ -103,10 +103,9 @@ Partial Public Class Withholdings
                     ' Converting a string to Boolean throws unless ElementData parses, e.g. "True"
                     ' or "False".
                     CType(ctrl, CheckBox).Checked = CType(xmlObject.ElementData, Boolean)
+                    Exit For
 
                 End If
-
-                Exit For
 
             Next
 
