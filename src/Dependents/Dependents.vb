@@ -3,6 +3,7 @@ Imports XMLTypes
 Public Class Dependents
     Inherits System.Windows.Forms.UserControl
     Private blnAlreadyLoaded As Boolean = False
+    Private lsiEditing As ListViewItem
 
 #Region " Public Properties"
     Public Property AlreadyLoaded() As Boolean
@@ -62,6 +63,7 @@ Public Class Dependents
 
         ' SelectedItems(0) requires a selected row.
         lsiDependents = lsvDependents.SelectedItems(0)
+        lsiEditing = lsiDependents
         With lsiDependents
             txtFirstname.Text = .Text.ToString
             txtMiddleName.Text = .SubItems(1).Text
@@ -109,7 +111,7 @@ Public Class Dependents
     Private Sub btnRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Dim intCount As Integer
 
-        intCount = lsvDependents.SelectedItems(0).Index
+        intCount = lsiEditing.Index
         lsvDependents.Items(intCount).Remove()
 
         ClearFields()
@@ -118,8 +120,8 @@ Public Class Dependents
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim lsiDependents As ListViewItem
 
-        ' Writes back to the row still selected since the double-click.
-        lsiDependents = lsvDependents.SelectedItems(0)
+        ' Writes back to the row that was double-clicked.
+        lsiDependents = lsiEditing
         With lsiDependents
             .Text = txtFirstname.Text 'First Name
             .SubItems(1).Text = txtMiddleName.Text
