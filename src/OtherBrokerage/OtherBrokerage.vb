@@ -11,6 +11,7 @@ Public Class OtherBrokerage
     ''' (False). Nothing in this class reads it.
     ''' </summary>
     Private blnAlreadyLoaded As Boolean = False
+    Private lviEditing As ListViewItem
 
 #Region " Windows Form Designer generated code "
 
@@ -46,50 +47,50 @@ Public Class OtherBrokerage
     ''' </summary>
     Default Public ReadOnly Property Institution(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(0).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(0).Text
         End Get
     End Property
 
     Public ReadOnly Property AccountValue(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(1).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(1).Text
         End Get
     End Property
 
     Public ReadOnly Property Stocks(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(2).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(2).Text
         End Get
     End Property
 
     Public ReadOnly Property Bonds(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(3).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(3).Text
         End Get
     End Property
 
     Public ReadOnly Property MutualFunds(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(4).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(4).Text
         End Get
     End Property
 
     Public ReadOnly Property Margin(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(5).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(5).Text
         End Get
     End Property
 
     Public ReadOnly Property Checkwriting(ByVal intListItem As Integer) As String
         Get
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(6).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(6).Text
         End Get
     End Property
 
     Public ReadOnly Property Other(ByVal intListItem As Integer) As String
         Get
             ' Index 7 is the "Debit Card" column.
-            Return lsvOtherBrokerage.Items(intListItem).SubItems(7).ToString
+            Return lsvOtherBrokerage.Items(intListItem).SubItems(7).Text
         End Get
     End Property
 #End Region
@@ -169,46 +170,38 @@ Public Class OtherBrokerage
 
         ' Loads the double-clicked row into the entry fields so btnEdit can write them back.
         lviSelected = lsvOtherBrokerage.SelectedItems(0)
+        lviEditing = lviSelected
 
         txtInstitutionName.Text = lviSelected.Text.ToString
 
         intCounter = 0
         cboTmp = cboApproximateValue
-        ' Walks the selection forward until the text matches. With no match, the last item stays
-        ' selected.
+        ' Walks the selection forward until the text matches. With no match, the stored text is
+        ' shown as it is.
         For intCounter = 0 To cboTmp.Items.Count - 1
             cboTmp.SelectedIndex = intCounter
             If cboTmp.Text = lviSelected.SubItems(1).Text Then Exit For
         Next
         ' An empty stored value falls back to the first combo entry.
-        If lviSelected.SubItems(1).Text = "" Then
+        If lviSelected.SubItems(1).Text = "" AndAlso cboTmp.Items.Count > 0 Then
             cboTmp.SelectedIndex = 0
+        ElseIf cboTmp.Text <> lviSelected.SubItems(1).Text Then
+            cboTmp.SelectedIndex = -1
+            cboTmp.Text = lviSelected.SubItems(1).Text
         End If
 
-        ' Check boxes are only ever set here, never unchecked.
-        If lviSelected.SubItems(2).Text = "Yes" Then
-            ckStockYes.Checked = True
-        End If
+        ' Check boxes are set to match the selected row.
+        ckStockYes.Checked = (lviSelected.SubItems(2).Text = "Yes")
 
-        If lviSelected.SubItems(3).Text = "Yes" Then
-            ckBondsYes.Checked = True
-        End If
+        ckBondsYes.Checked = (lviSelected.SubItems(3).Text = "Yes")
 
-        If lviSelected.SubItems(4).Text = "Yes" Then
-            ckMutualFundsYes.Checked = True
-        End If
+        ckMutualFundsYes.Checked = (lviSelected.SubItems(4).Text = "Yes")
 
-        If lviSelected.SubItems(5).Text = "Yes" Then
-            ckMarginYes.Checked = True
-        End If
+        ckMarginYes.Checked = (lviSelected.SubItems(5).Text = "Yes")
 
-        If lviSelected.SubItems(6).Text = "Yes" Then
-            ckCheckWritingyes.Checked = True
-        End If
+        ckCheckWritingyes.Checked = (lviSelected.SubItems(6).Text = "Yes")
 
-        If lviSelected.SubItems(7).Text = "Yes" Then
-            ckDebitCardYes.Checked = True
-        End If
+        ckDebitCardYes.Checked = (lviSelected.SubItems(7).Text = "Yes")
 
         lviSelected = Nothing
 
@@ -275,7 +268,7 @@ Public Class OtherBrokerage
         ' they are.
         If lsvOtherBrokerage.SelectedItems.Count = 0 Then Exit Sub
 
-        intPosition = lsvOtherBrokerage.SelectedItems(0).Index()
+        intPosition = lviEditing.Index()
         lsvOtherBrokerage.Items(intPosition).Remove()
 
         ClearFields()
@@ -288,9 +281,9 @@ Public Class OtherBrokerage
 
         If lsvOtherBrokerage.SelectedItems.Count = 0 Then Exit Sub
 
-        lviUpdated = lsvOtherBrokerage.SelectedItems(0)
+        lviUpdated = lviEditing
 
-        ' The selected row is updated in place, using the same column order as btnAdd_Click.
+        ' The double-clicked row is updated in place, using the same column order as btnAdd_Click.
         lviUpdated.Text = txtInstitutionName.Text
         lviUpdated.SubItems(1).Text = cboApproximateValue.Text
 
