@@ -76,7 +76,7 @@ Public Class AdditionalInformation
     ''' This initializes the properties of the SSN User Control.
     ''' </summary>
     Public Sub GetSSNTypeList(ByVal strSSNType As String)
-        SSN.GetSSNTypeList("")
+        SSN.GetSSNTypeList(strSSNType)
     End Sub
     ''' <summary>
     ''' Builds one tagged item per value, in the group box's control order: TaxNumber, TaxType,
