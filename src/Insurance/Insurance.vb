@@ -369,7 +369,12 @@ Public Class Insurance
         Next
         'if we got here with no value to match, set to the 0 index
         If strLookupValue = "" Then
-            cboControl.SelectedIndex = 0
+            If cboControl.Items.Count > 0 Then
+                cboControl.SelectedIndex = 0
+            End If
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
         End If
     End Sub
 
