@@ -29,8 +29,8 @@ Partial Public Class Retirement
 
   Public WriteOnly Property FontBold() As Boolean
     Set(ByVal Value As Boolean)
-      ckEligibleYes.Font = New System.Drawing.Font(ckEligibleYes.Font, FontStyle.Regular)
-      txtCustodian.Font = New System.Drawing.Font(txtCustodian.Font, FontStyle.Regular)
+      ckEligibleYes.Font = New System.Drawing.Font(ckEligibleYes.Font, If(Value, FontStyle.Bold, FontStyle.Regular))
+      txtCustodian.Font = New System.Drawing.Font(txtCustodian.Font, If(Value, FontStyle.Bold, FontStyle.Regular))
     End Set
   End Property
 
