@@ -344,7 +344,10 @@ Public Class ContactMethod
             End If
         Next
         If strLookupValue = "" Then
-            cboControl.SelectedIndex = 0
+            If cboControl.Items.Count > 0 Then cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
         End If
     End Sub
 
