@@ -13,6 +13,9 @@ Public Class Associate
   'Checks to see if the listview has been loaded
   Dim blnAlreadyLoaded As Boolean = False
 
+  'Holds the row loaded for editing by a double-click
+  Dim lsiLoaded As ListViewItem = Nothing
+
   ''' <summary>
   ''' Set to True by RetrieveArrayList and to False by ClearControls; this class never reads it
   ''' itself.
@@ -33,7 +36,7 @@ Public Class Associate
     End With
   End Sub
   Public Sub GetSSNTypeList(ByVal strSSNType As String)
-    Ssn1.GetSSNTypeList("")
+    Ssn1.GetSSNTypeList(strSSNType)
   End Sub
 
   Public Sub SetLabelText()
@@ -60,6 +63,7 @@ Public Class Associate
     StateCountry1.RunMatch = True
     StateCountry1.StateCountry = lsiRecord.SubItems(MetaDataTypes.Associate.StateCountry).Text
 
+    lsiLoaded = lsiRecord
     lsiRecord = Nothing
     ' Switches to edit mode so that Edit and Remove act on the row just loaded.
     ButtonState(True)
@@ -93,7 +97,7 @@ Public Class Associate
     Dim intRow As Integer
 
     'Removes the selected row and clears the text boxes
-    intRow = lsvAssociate.SelectedItems(0).Index
+    intRow = lsiLoaded.Index
     ' Clearing the fields and switching back to add mode is needed because the loaded row no
     ' longer exists.
     lsvAssociate.Items(intRow).Remove()
@@ -103,7 +107,7 @@ Public Class Associate
   End Sub
 
   Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-    Dim lsiRecord As ListViewItem = lsvAssociate.SelectedItems(0)
+    Dim lsiRecord As ListViewItem = lsiLoaded
 
     'Redefines the data in the listview and then clears the text boxes
     lsiRecord.Text = txtFirst.Text
@@ -133,7 +137,7 @@ Public Class Associate
         ctrl.Text = ""
       ElseIf TypeOf ctrl Is ComboBox Then
         Dim ccb As ComboBox = CType(ctrl, ComboBox)
-        ccb.SelectedItem = 0
+        If ccb.Items.Count > 0 Then ccb.SelectedIndex = 0
       ElseIf TypeOf ctrl Is Telephone.Telephone Then
         Telephone.PhoneNumber = ""
       ElseIf TypeOf ctrl Is StateCountry.StateCountry Then
@@ -340,76 +344,76 @@ Public Class Associate
   ''' </summary>
   Default Public ReadOnly Property FirstName(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.FirstName).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.FirstName).Text
     End Get
 
   End Property
 
   Public ReadOnly Property MiddleName(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.MiddleInitial).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.MiddleInitial).Text
     End Get
   End Property
 
   Public ReadOnly Property LastName(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.LastName).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.LastName).Text
     End Get
 
   End Property
 
   Public ReadOnly Property SSN(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.TaxNumber).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.TaxNumber).Text
     End Get
 
   End Property
 
   Public ReadOnly Property SSNType(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.TaxType).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.TaxType).Text
     End Get
 
   End Property
 
   Public ReadOnly Property Phone(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.PhoneNumber).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.PhoneNumber).Text
     End Get
 
   End Property
 
   Public ReadOnly Property Address1(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.Address).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.Address).Text
     End Get
 
   End Property
 
   Public ReadOnly Property Address2(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.Address2).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.Address2).Text
     End Get
 
   End Property
 
   Public ReadOnly Property Zip(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.ZipCode).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.ZipCode).Text
     End Get
 
   End Property
 
   Public ReadOnly Property City(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.City).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.City).Text
     End Get
 
   End Property
 
   Public ReadOnly Property State(ByVal intListItem As Integer) As String
     Get
-      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.StateCountry).ToString
+      Return lsvAssociate.Items(intListItem).SubItems(MetaDataTypes.Associate.StateCountry).Text
     End Get
 
   End Property
