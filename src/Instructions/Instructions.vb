@@ -145,6 +145,7 @@ Public Class Instructions
         ' Clearing first means a failed read leaves the combo box empty instead of holding stale
         ' items.
         cboLoader.Items.Clear()
+        cboLoader.BeginUpdate()
         Try
             dsInstructions = New DataSet
             strPath = Application.StartupPath & "\XML\" & strResourceName
@@ -153,13 +154,13 @@ Public Class Instructions
             xmlInstructionsDocument.Load(strPath)
             ' Only the first column of each row in the "Type" table is used, trimmed.
             dtInstructions = xmlInstructionsDocument.DataSet.Tables.Item("Type")
-            cboLoader.BeginUpdate()
             For iRow = 0 To dtInstructions.Rows.Count - 1
                 cboLoader.Items.Add(dtInstructions.Rows(iRow).Item(0).ToString.Trim)
             Next
-            cboLoader.EndUpdate()
         Catch ex
             MessageBox.Show(strResourceName & " - " & ex.ToString)
+        Finally
+            cboLoader.EndUpdate()
         End Try
         If strLookup <> "" Then
             For iRow = 0 To cboLoader.Items.Count - 1
@@ -289,12 +290,17 @@ Public Class Instructions
     Private Sub FindComboMatch(ByVal cboControl As ComboBox, ByVal strLookupValue As String)
         Dim iBoxCounter As Integer = 0
         ' Each index is selected in turn, so SelectedIndexChanged fires for every item tried. If
-        ' nothing matches, the last item stays selected unless the lookup value is empty.
+        ' nothing matches, a non-empty lookup value is shown as it was saved.
         For iBoxCounter = 0 To cboControl.Items.Count - 1
             cboControl.SelectedIndex = iBoxCounter
             If cboControl.Text = strLookupValue Then Exit Sub
         Next
-        If strLookupValue = "" Then cboControl.SelectedIndex = 0
+        If strLookupValue = "" Then
+            If cboControl.Items.Count > 0 Then cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
+        End If
     End Sub
 #End Region
 
