@@ -178,6 +178,9 @@ Public Class Income
         'if we got here with no value to match, set to the 0 index
         If strLookupValue = "" Then
             cboControl.SelectedIndex = 0
+        Else
+            cboControl.SelectedIndex = -1
+            cboControl.Text = strLookupValue
         End If
     End Sub
 
