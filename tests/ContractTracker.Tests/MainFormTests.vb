@@ -48,6 +48,17 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ChangingTheTypeFromTrustTurnsItsTransactionsPageOff()
+        StartProgram("new.xml")
+        Using frmMain As MainForm = StartAccount("Trust")
+            ClickTab(frmMain.tbpAccountDetail)
+            Pick(Field(frmMain.AccountInfo1, "Type"), "IRA - Roth")
+            ClickTab(frmMain.tbpAccountNames)
+            Assert.False(frmMain.tbpTransactions.Enabled)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("Corporation", "tbpAssociates")>
     <InlineData("Joint - Tenant by Entirety", "tbpSpouse")>

@@ -87,4 +87,58 @@ Public Class SectionTests
         Assert.Equal({"IL - Illinois", "NY - New York", "Yes", "Yes"}, {loaded.AccountState, loaded.ShipState, loaded.Redemption, loaded.Margin})
     End Sub
 
+    <Theory>
+    <InlineData(GetType(Dependents.Dependents), "lsvDependents", "txtFirstname")>
+    <InlineData(GetType(Associates.Associate), "lsvAssociate", "txtFirst")>
+    <InlineData(GetType(OtherBrokerage.OtherBrokerage), "lsvOtherBrokerage", "txtInstitutionName")>
+    <InlineData(GetType(DuplicateCopy.DuplicateCopy), "lsvDuplicate", "txtFirst")>
+    Public Sub EditAndRemoveActOnTheRowDoubleClicked(ByVal typList As Type, ByVal strList As String, ByVal strNameBox As String)
+        Using frmHost As New Form
+            Dim ctl As Control = Activator.CreateInstance(typList)
+            frmHost.Controls.Add(ctl)
+            frmHost.Show()
+            For Each strName In {"Ann", "Bo", "Cy"}
+                Named(ctl, strNameBox).Text = strName
+                CType(Named(ctl, "btnAdd"), Button).PerformClick()
+            Next
+            Dim lsvRows As ListView = Named(ctl, strList)
+            DoubleClickRow(lsvRows, 0)
+            lsvRows.Items(0).Selected = False
+            lsvRows.Items(1).Selected = True
+            Named(ctl, strNameBox).Text = "Ada"
+            CType(Named(ctl, "btnEdit"), Button).PerformClick()
+            DoubleClickRow(lsvRows, 2)
+            lsvRows.Items(2).Selected = False
+            lsvRows.Items(1).Selected = True
+            CType(Named(ctl, "btnRemove"), Button).PerformClick()
+            Assert.Equal({"Ada", "Bo"}, lsvRows.Items.Cast(Of ListViewItem)().Select(Function(lsi) lsi.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OtherBrokerageRowShowsOnlyItsOwnChecks()
+        Using frmHost As New Form
+            Dim ctl As New OtherBrokerage.OtherBrokerage
+            frmHost.Controls.Add(ctl)
+            frmHost.Show()
+            Dim ckStock As CheckBox = Named(ctl, "ckStockYes")
+            ckStock.Checked = True
+            CType(Named(ctl, "btnAdd"), Button).PerformClick()
+            CType(Named(ctl, "btnAdd"), Button).PerformClick()
+            DoubleClickRow(Named(ctl, "lsvOtherBrokerage"), 0)
+            DoubleClickRow(Named(ctl, "lsvOtherBrokerage"), 1)
+            Assert.False(ckStock.Checked)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Selects one row of the list and double-clicks it, as a user picks a row to change.
+    ''' </summary>
+    Private Sub DoubleClickRow(ByVal lsvRows As ListView, ByVal intRow As Integer)
+        For Each lsi As ListViewItem In lsvRows.Items
+            lsi.Selected = (lsi.Index = intRow)
+        Next
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lsvRows, {EventArgs.Empty})
+    End Sub
+
 End Class
