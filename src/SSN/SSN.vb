@@ -60,6 +60,7 @@ Partial Public Class SSN
             strTempTaxID = strTaxIDType
             strTaxIDType = Value
             If RunMatch = True Then
+                blnItFailed = False
                 Call MatchingListValue()
                 'Value was not found so reset it.
                 If blnItFailed = True Then strTaxIDType = strTempTaxID
@@ -98,15 +99,16 @@ Partial Public Class SSN
                 Next
                 'if the value where not the same then use the sorce value
                 'value is wrong so reset
-                If lngList = cboSSNTaxID.Items.Count And strTaxType = "" Then
+                If lngList = cboSSNTaxID.Items.Count Then
+                    blnItFailed = True
                     cboSSNTaxID.SelectedIndex = lngListIndex
                 End If
             End With
-            ' Found or not, the match is over, so the user's own choices count again.
-            blnMatchingTaxID = False
         Catch EX1 As Exception
             MessageBox.Show(EX1.ToString)
         End Try
+        ' Found, missed or failed, the match is over, so the user's own choices count again.
+        blnMatchingTaxID = False
     End Sub
 
     ' Loads datasets into combo box.
