@@ -353,9 +353,7 @@ namespace WizardClassCreator
 				case "InvestmentStyle":
 					petuna.AcctType[loc].AccountDetail.AccountInstructions.InvestmentStyle = obj.ElementData;
 					break;
-				// This overload matches the tag spelled "ReinvestPrinciple", while the list
-				// overload matches "ReinvestPrincipal". Both write the same property.
-				case "ReinvestPrinciple":
+				case "ReinvestPrincipal":
 					petuna.AcctType[loc].AccountDetail.AccountInstructions.ReinvestPrincipal = Convert.ToBoolean(obj.ElementData);
 					break;
 				case "Receive1099":

@@ -525,13 +525,14 @@ namespace WizardClassCreator
             int member,
             int otherbrokerage)
         {
-            // Every account with this AccountID is changed, and member is used as a raw Financials
-            // index without a bounds check, so an index that is too high throws.
+            // Every account with this AccountID is changed. Members 2 to 4 sit in slots 1 to 3,
+            // where SetOtherBrokerage stores them.
+            int slot = member == 0 ? 0 : member - 1;
             for (int i = 0; i < this.petuna.AcctType.Length; i++)
             {
                 if (this.petuna.AcctType[i].AccountID == AccountID)
                 {
-                    this.petuna.AcctType[i].Financials[member].RemoveOtherBrokerage(otherbrokerage);
+                    this.petuna.AcctType[i].Financials[slot].RemoveOtherBrokerage(otherbrokerage);
                 }
             }
         }
